@@ -222,7 +222,10 @@ Public Class KeynesianModelClass
 
     End Sub
     Public Function Reinitialize()
-
+        ' clear the last results
+        mList.Clear()
+        mPeriodCount = 0
+        mSystemFailure = False
     End Function
 
     Public Sub New()

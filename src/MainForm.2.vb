@@ -284,6 +284,7 @@ Partial Public Class MainForm
                 DisplayAdaptiveResults()
             ElseIf RAMRationalRadioButton.Checked Then
                 mRAM.RunModel(RationalAdaptiveModelClass.Model.Rational)
+                DisplayAdaptiveResults()
             End If
         End If
     End Sub
@@ -382,7 +383,7 @@ Partial Public Class MainForm
         End With
 
         'Plot the preserved values
-        For Period = 1 To mRAM.PreservedValues.List.Count - 2
+        For Period = 1 To mRAM.PreservedValues.List.Count - 1
             ' Every list item must be a PeriodStructure, or CType throws InvalidCastException.
             prevPeriodData = CType(mRAM.PreservedValues.List(CInt(Period - 1)), RationalAdaptiveModelClass.PeriodStructure)
             currPeriodData = CType(mRAM.PreservedValues.List(CInt(Period)), RationalAdaptiveModelClass.PeriodStructure)
