@@ -151,9 +151,7 @@ Public Class RationalAdaptiveModelClass
             mMaxNationalIncomeAbs = Max(mMaxNationalIncomeAbs, Abs([structure].Y))
 
             ' Ends once growth settles from period 2 on, or when it is lost or past the bound.
-            If mList.Count >= 2 And Abs([structure].Y - previousY) < mPrecisionTerminate Then
-                again = False
-            ElseIf Double.IsNaN([structure].Y) Or Abs([structure].Y) > FailureThreshhold Then
+            If (mList.Count >= 2 And Abs([structure].Y - previousY) < mPrecisionTerminate) Or Double.IsNaN([structure].Y) Or Abs([structure].Y) > FailureThreshhold Then
                 again = False
             End If
             previousY = [structure].Y
