@@ -236,6 +236,9 @@ Partial Public Class MainForm
         Dim Ok As Boolean
         Ok = True
 
+        'Clear the error label
+        RAMErrorLabel.Text = ""
+
         'Validate inputs
         If IsNumeric(RAMATextBox.Text) And IsNumeric(RAMCTextBox.Text) Then
             If IsNumeric(RAMGrowthMoneySupplyTextBox.Text) And IsNumeric(RAMUnemploymentTextBox.Text) Then

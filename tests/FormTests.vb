@@ -157,6 +157,11 @@ Public Class MainFormTests
 
         Assert.Equal("Parameters need to be numeric values", mForm.RAMErrorLabel.Text)
         Assert.Equal("", mForm.RAMIMInflationTextBox.Text)
+
+        mForm.RAMATextBox.Text = "0.5"
+        mForm.RAMRunButton.PerformClick()
+        Assert.Equal("", mForm.RAMErrorLabel.Text)
+        Assert.Equal("4.83333", mForm.RAMIMUnemploymentResultTextBox.Text)
     End Sub
 
     <Fact>
