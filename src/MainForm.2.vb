@@ -257,6 +257,11 @@ Partial Public Class MainForm
             RAMErrorLabel.Text = "Parameters need to be numeric values"
         End If
 
+        If Ok And Not IsNumeric(RAMPrecisionTerminateTextBox.Text) Then
+            Ok = False
+            RAMErrorLabel.Text = "Terminate condition must be a numeric value"
+        End If
+
         RAMInputsOK = Ok
     End Function
 

@@ -162,6 +162,10 @@ Public Class MainFormTests
         mForm.RAMRunButton.PerformClick()
         Assert.Equal("", mForm.RAMErrorLabel.Text)
         Assert.Equal("4.83333", mForm.RAMIMUnemploymentResultTextBox.Text)
+
+        mForm.RAMPrecisionTerminateTextBox.Text = ""
+        mForm.RAMRunButton.PerformClick()
+        Assert.Equal("Terminate condition must be a numeric value", mForm.RAMErrorLabel.Text)
     End Sub
 
     <Fact>
