@@ -199,6 +199,7 @@ Public Class KeynesianModelClass
             mNationalIncome(TimeFrame.ShortRun) = (-mA * mInterestRate(TimeFrame.ShortRun)) / (1 - (mA * mPriceRateChange))
             mInflation(TimeFrame.ShortRun) = mPriceRateChange * mNationalIncome(TimeFrame.ShortRun)
             mNationalIncomeScaled(TimeFrame.ShortRun) = mNationalIncome(TimeFrame.ShortRun) * mNationalIncomeScaleFactor
+            [structure].TimePeriod = period
             [structure].NationalIncome = mNationalIncome(TimeFrame.ShortRun)
             [structure].PriceLevel = mPriceLevel(TimeFrame.ShortRun)
             [structure].Inflation = mInflation(TimeFrame.ShortRun)
