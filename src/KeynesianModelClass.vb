@@ -119,11 +119,7 @@ Public Class KeynesianModelClass
             If index < mList.Count And index >= 0 Then
                 Return (mList(CInt(index)))
             Else
-                Dim dtype As Object = Nothing
-                If dtype Is Nothing Then
-                    dtype = (New PeriodStructure)
-                End If
-                Return (dtype)
+                Return (New PeriodStructure)
             End If
         End Get
     End Property
@@ -159,7 +155,7 @@ Public Class KeynesianModelClass
     ''' </summary>
     Public Sub RunModel()
         ' initialize price level to 0
-        mPriceLevel(0) = 0
+        mPriceLevel(TimeFrame.BasePeriod) = 0
         ' initialize period count
         mPeriodCount = 0
         ' clear all previous results
@@ -167,10 +163,10 @@ Public Class KeynesianModelClass
         ' set system failure flag
         mSystemFailure = False
         ' compute base line interest rate
-        mInterestRate(TimeFrame.BasePeriod) = (mPriceLevel(0) - mMoneySupply) / mK
+        mInterestRate(TimeFrame.BasePeriod) = (mPriceLevel(TimeFrame.BasePeriod) - mMoneySupply) / mK
         ' compute base national income
-        mNationalIncome(mPriceLevel(0)) = (-mA * mInterestRate(mPriceLevel(0))) / (1 - (mA * mPriceRateChange))
-        mInflation(mPriceLevel(0)) = mPriceRateChange * mNationalIncome(mPriceLevel(0))
+        mNationalIncome(TimeFrame.BasePeriod) = (-mA * mInterestRate(TimeFrame.BasePeriod)) / (1 - (mA * mPriceRateChange))
+        mInflation(TimeFrame.BasePeriod) = mPriceRateChange * mNationalIncome(TimeFrame.BasePeriod)
         ' compute the national income scale factor so that along the price level
         mNationalIncomeScaleFactor = ComputeScaleFactor(mNationalIncome(TimeFrame.BasePeriod), NationalIncomeScaled(TimeFrame.BasePeriod))
         Dim period As Long
@@ -178,7 +174,6 @@ Public Class KeynesianModelClass
         ' A value type, so each Add stores a separate boxed copy and reusing this variable is
         ' harmless.
         Dim [structure] As PeriodStructure
-        Dim buffer As String
         ' A percentage of the base scaled income. Example: base 200 and terminate 5 give a bound
         ' of 10.
         Dim scaleTerminate As Decimal = (mNationalIncomeScaled(TimeFrame.BasePeriod) * mNationalIncomeScaleTerminate) / 100
@@ -222,12 +217,12 @@ Public Class KeynesianModelClass
         End While
 
     End Sub
-    Public Function Reinitialize()
+    Public Sub Reinitialize()
         ' clear the last results
         mList.Clear()
         mPeriodCount = 0
         mSystemFailure = False
-    End Function
+    End Sub
 
     Public Sub New()
     End Sub
