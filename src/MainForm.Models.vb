@@ -195,13 +195,13 @@ Partial Public Class MainForm
             mKMPlotter.PlotLine(Period - 1, CDbl(prevPeriodData.NationalIncomeScaled), Period, CDbl(currPeriodData.NationalIncomeScaled))
 
             'Create and display the information string
-            DisplayString = "Scaled National Income " & Math.Round(prevPeriodData.NationalIncomeScaled, 5) & vbCrLf
+            DisplayString = "Scaled National Income " & Math.Round(prevPeriodData.NationalIncomeScaled, DecimalAccuracy) & vbCrLf
             ' Each line is put in front of the earlier ones, so the block reads Period, Price
             ' Level, Inflation, Interest Rate, National Income, then Scaled National Income.
-            DisplayString = "National Income " & Math.Round(prevPeriodData.NationalIncome, 5) & vbCrLf & DisplayString
-            DisplayString = "Interest Rate " & Math.Round(prevPeriodData.InterestRate, 5) & vbCrLf & DisplayString
-            DisplayString = "Inflation " & Math.Round(prevPeriodData.Inflation, 5) & vbCrLf & DisplayString
-            DisplayString = "Price Level " & Math.Round(prevPeriodData.PriceLevel, 5) & vbCrLf & DisplayString
+            DisplayString = "National Income " & Math.Round(prevPeriodData.NationalIncome, DecimalAccuracy) & vbCrLf & DisplayString
+            DisplayString = "Interest Rate " & Math.Round(prevPeriodData.InterestRate, DecimalAccuracy) & vbCrLf & DisplayString
+            DisplayString = "Inflation " & Math.Round(prevPeriodData.Inflation, DecimalAccuracy) & vbCrLf & DisplayString
+            DisplayString = "Price Level " & Math.Round(prevPeriodData.PriceLevel, DecimalAccuracy) & vbCrLf & DisplayString
             DisplayString = vbCrLf & "Period " & Period & " Changes:" & vbCrLf & DisplayString
             ' Suppressing text skips only the listing; the plot is still drawn for every period.
             If KMSuppressTextCheckBox.Checked = False Then
@@ -212,14 +212,14 @@ Partial Public Class MainForm
         Next
 
         'Display the information summary table
-        KMInterestIMTextBox.Text = Math.Round(mKM.InterestRate(KeynesianModelClass.TimeFrame.BasePeriod), 5)
-        KMInflationIMTextBox.Text = Math.Round(mKM.Inflation(KeynesianModelClass.TimeFrame.BasePeriod), 5)
-        KMIncomeIMTextBox.Text = Math.Round(mKM.NationalIncome(KeynesianModelClass.TimeFrame.BasePeriod), 5)
-        KMScaledIncomeIMTextBox.Text = Math.Round(mKM.NationalIncomeScaled(KeynesianModelClass.TimeFrame.BasePeriod), 5)
-        KMInterestFinalTextBox.Text = Math.Round(mKM.InterestRate(KeynesianModelClass.TimeFrame.ShortRun), 5)
-        KMInflationFinalTextBox.Text = Math.Round(mKM.Inflation(KeynesianModelClass.TimeFrame.ShortRun), 5)
-        KMIncomeFinalTextBox.Text = Math.Round(mKM.NationalIncome(KeynesianModelClass.TimeFrame.ShortRun), 5)
-        KMScaledIncomeFinalTextBox.Text = Math.Round(mKM.NationalIncomeScaled(KeynesianModelClass.TimeFrame.ShortRun), 5)
+        KMInterestIMTextBox.Text = Math.Round(mKM.InterestRate(KeynesianModelClass.TimeFrame.BasePeriod), DecimalAccuracy)
+        KMInflationIMTextBox.Text = Math.Round(mKM.Inflation(KeynesianModelClass.TimeFrame.BasePeriod), DecimalAccuracy)
+        KMIncomeIMTextBox.Text = Math.Round(mKM.NationalIncome(KeynesianModelClass.TimeFrame.BasePeriod), DecimalAccuracy)
+        KMScaledIncomeIMTextBox.Text = Math.Round(mKM.NationalIncomeScaled(KeynesianModelClass.TimeFrame.BasePeriod), DecimalAccuracy)
+        KMInterestFinalTextBox.Text = Math.Round(mKM.InterestRate(KeynesianModelClass.TimeFrame.ShortRun), DecimalAccuracy)
+        KMInflationFinalTextBox.Text = Math.Round(mKM.Inflation(KeynesianModelClass.TimeFrame.ShortRun), DecimalAccuracy)
+        KMIncomeFinalTextBox.Text = Math.Round(mKM.NationalIncome(KeynesianModelClass.TimeFrame.ShortRun), DecimalAccuracy)
+        KMScaledIncomeFinalTextBox.Text = Math.Round(mKM.NationalIncomeScaled(KeynesianModelClass.TimeFrame.ShortRun), DecimalAccuracy)
 
         ' The long-run interest, inflation and income are always shown as 0, and the long-run
         ' price is shown as the money supply.
@@ -321,9 +321,9 @@ Partial Public Class MainForm
         RAMInfoRichTextBox.Clear()
 
         'Display inflation and growth immediate
-        RAMIMUnemploymentResultTextBox.Text = Math.Round(mRAM.PeriodData(0).Unemployment, 5)
-        RAMIMIncomeGrowthResultTextBox.Text = Math.Round(mRAM.PeriodData(0).Y, 5)
-        RAMIMInflationTextBox.Text = Math.Round(mRAM.PeriodData(0).Inflation, 5)
+        RAMIMUnemploymentResultTextBox.Text = Math.Round(mRAM.PeriodData(0).Unemployment, DecimalAccuracy)
+        RAMIMIncomeGrowthResultTextBox.Text = Math.Round(mRAM.PeriodData(0).Y, DecimalAccuracy)
+        RAMIMInflationTextBox.Text = Math.Round(mRAM.PeriodData(0).Inflation, DecimalAccuracy)
 
         'Display the results
         For Period = 1 To mRAM.PeriodCount - 1
@@ -334,17 +334,17 @@ Partial Public Class MainForm
             mRAMPlotter.PlotLine(CLng(Period - 1), prevPeriodData.Y, CLng(Period), currPeriodData.Y)
 
             'Create and display the information string
-            DisplayString = "Growth of National Income " & Math.Round(mRAM.PeriodData(Period).Y, 5) & vbCrLf
-            DisplayString = "Inflation " & Math.Round(mRAM.PeriodData(Period).Inflation, 5) & vbCrLf & DisplayString
-            DisplayString = "Unemployment " & Math.Round(mRAM.PeriodData(Period).Unemployment, 5) & vbCrLf & DisplayString
+            DisplayString = "Growth of National Income " & Math.Round(mRAM.PeriodData(Period).Y, DecimalAccuracy) & vbCrLf
+            DisplayString = "Inflation " & Math.Round(mRAM.PeriodData(Period).Inflation, DecimalAccuracy) & vbCrLf & DisplayString
+            DisplayString = "Unemployment " & Math.Round(mRAM.PeriodData(Period).Unemployment, DecimalAccuracy) & vbCrLf & DisplayString
             DisplayString = vbCrLf & "Period " & Period & vbCrLf & DisplayString
             RAMInfoRichTextBox.AppendText(DisplayString)
 
             ' These boxes are overwritten on every pass, so they end up holding period PeriodCount
             ' - 1. With one period or fewer they keep their earlier text.
-            RAMFinalIncomeGrowthTextBox.Text = Math.Round(mRAM.PeriodData(Period).Y, 5)
-            RAMFinalInflationTextBox.Text = Math.Round(mRAM.PeriodData(Period).Inflation, 5)
-            RAMFinalUnemploymentTextBox.Text = Math.Round(mRAM.PeriodData(Period).Unemployment, 5)
+            RAMFinalIncomeGrowthTextBox.Text = Math.Round(mRAM.PeriodData(Period).Y, DecimalAccuracy)
+            RAMFinalInflationTextBox.Text = Math.Round(mRAM.PeriodData(Period).Inflation, DecimalAccuracy)
+            RAMFinalUnemploymentTextBox.Text = Math.Round(mRAM.PeriodData(Period).Unemployment, DecimalAccuracy)
 
             'Allow periodic windows updates
             Application.DoEvents()
