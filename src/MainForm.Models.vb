@@ -22,7 +22,7 @@ Partial Public Class MainForm
         InitializeComponent()
     End Sub
 
-    'Reqmod: Form overrides dispose to clean up the component list.
+    'Form overrides dispose to clean up the component list.
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing Then
             If Not (components Is Nothing) Then
@@ -58,13 +58,13 @@ Partial Public Class MainForm
 
 #Region "Win Form Code: Keynesian Model Functions"
     ''' <summary>
-    ''' Returns False and sets KMErrorLabel when any required input is not numeric or the K and
+    ''' Returns False and sets KMErrorLabel when any required input is not numeric or the a and
     ''' Speed product is too large.
     ''' </summary>
     Private Function KMInputsOK() As Boolean
         'This function validitates inputs into the Keynesian Model
         Dim Ok As Boolean
-        Dim K, Speed As Double
+        Dim A, Speed As Double
 
         Ok = True
 
@@ -73,12 +73,12 @@ Partial Public Class MainForm
 
         'Text validity
         If IsNumeric(KMATextBox.Text) And IsNumeric(KMSpeedTextBox.Text) Then
-            'Check that K*Speed < 1
-            K = CDbl(KMATextBox.Text)
+            'Check that A*Speed < 1
+            A = CDbl(KMATextBox.Text)
             Speed = CDbl(KMSpeedTextBox.Text)
             ' The value in KMATextBox times Speed must not exceed 0.999, so 0.5 and 1.9 give 0.95
             ' and pass, while 0.5 and 2 give 1.0 and fail.
-            If K * Speed > 0.999 Then
+            If A * Speed > 0.999 Then
                 KMErrorLabel.Text = "The product of K and Speed must be less than 1"
                 Ok = False
             End If
@@ -87,7 +87,7 @@ Partial Public Class MainForm
             Ok = False
         End If
 
-        ' This check runs even after the K and Speed check fails, so its message replaces the
+        ' This check runs even after the a and Speed check fails, so its message replaces the
         ' earlier one and only the last failure is shown.
         If Not IsNumeric(KMMoneySupplyTextBox.Text) Then
             KMErrorLabel.Text = "Please enter a numeric value for the money supply"
