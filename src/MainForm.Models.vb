@@ -167,7 +167,7 @@ Partial Public Class MainForm
             .XLowerBound = 0
             ' The Y range is symmetric about zero at plus and minus the base scaled income, so a
             ' base of 100 gives -100 to 100.
-            .YLowerBound = CDbl(-1 * CDec(mKM.NationalIncomeScaled(KeynesianModelClass.TimeFrame.BasePeriod)))
+            .YLowerBound = CDbl(-1 * mKM.NationalIncomeScaled(KeynesianModelClass.TimeFrame.BasePeriod))
             ' Two extra periods leave a margin to the right of the last point.
             .XUpperBound = mKM.PeriodCount + 2
             .YUpperBound = CDbl(mKM.NationalIncomeScaled(KeynesianModelClass.TimeFrame.BasePeriod))
@@ -309,9 +309,9 @@ Partial Public Class MainForm
             'Set plotter scaling
             .XLowerBound = 0
             ' The Y range is symmetric at plus and minus the largest absolute national income.
-            .YLowerBound = CDbl(-mRAM.MaxNationalIncomeAbs)
+            .YLowerBound = -mRAM.MaxNationalIncomeAbs
             .XUpperBound = mRAM.PeriodCount + 2
-            .YUpperBound = CDbl(mRAM.MaxNationalIncomeAbs)
+            .YUpperBound = mRAM.MaxNationalIncomeAbs
 
             'Draw the axis
             .PlotAxis(Drawing.Color.DarkGreen)
@@ -327,11 +327,11 @@ Partial Public Class MainForm
 
         'Display the results
         For Period = 1 To mRAM.PeriodCount - 1
-            prevPeriodData = mRAM.PeriodData(CLng(Period - 1))
-            currPeriodData = mRAM.PeriodData(CLng(Period))
+            prevPeriodData = mRAM.PeriodData(Period - 1)
+            currPeriodData = mRAM.PeriodData(Period)
 
             'Plot the price response for each period
-            mRAMPlotter.PlotLine(CLng(Period - 1), prevPeriodData.Y, CLng(Period), currPeriodData.Y)
+            mRAMPlotter.PlotLine(Period - 1, prevPeriodData.Y, Period, currPeriodData.Y)
 
             'Create and display the information string
             DisplayString = "Growth of National Income " & Math.Round(mRAM.PeriodData(Period).Y, DecimalAccuracy) & vbCrLf
@@ -368,9 +368,9 @@ Partial Public Class MainForm
             'Set plotter scaling
             .XLowerBound = 0
             ' Abs keeps the range symmetric even when the stored maximum is negative.
-            .YLowerBound = -1 * System.Math.Abs(CDbl(mRAM.PreservedValues.MaxNationalIncome))
+            .YLowerBound = -1 * System.Math.Abs(mRAM.PreservedValues.MaxNationalIncome)
             .XUpperBound = mRAM.PreservedValues.List.Count + 2
-            .YUpperBound = System.Math.Abs(CDbl(mRAM.PreservedValues.MaxNationalIncome))
+            .YUpperBound = System.Math.Abs(mRAM.PreservedValues.MaxNationalIncome)
 
             'Draw the axis
             .PlotAxis(Drawing.Color.DarkGreen)
@@ -395,7 +395,7 @@ Partial Public Class MainForm
             ' Every list item must be a PeriodStructure, or CType throws InvalidCastException.
             prevPeriodData = CType(mRAM.PreservedValues.List(CInt(Period - 1)), RationalAdaptiveModelClass.PeriodStructure)
             currPeriodData = CType(mRAM.PreservedValues.List(CInt(Period)), RationalAdaptiveModelClass.PeriodStructure)
-            mRAMPreservedPlotter.PlotLine(CLng(Period - 1), prevPeriodData.Y, CLng(Period), currPeriodData.Y)
+            mRAMPreservedPlotter.PlotLine(Period - 1, prevPeriodData.Y, Period, currPeriodData.Y)
 
             'Allow periodic windows updates
             Application.DoEvents()
